@@ -170,7 +170,7 @@ Module modMain
         ConnectionProperties.DisableWindowDrag = DBtoBoolean(RDPConnection.disableFullWindowDrag)
     End Sub
 
-    Friend Sub LoadICAConnectionProperties(ByRef ConnectionProperties As ICAWindow.ICAConnectionProperties)
+    Friend Sub LoadICAConnectionProperties(ByRef ConnectionProperties As ICAConnectionProperties)
         Dim ConnectionID As String = ConnectionProperties.connectionID
         Dim ICAConnection As dataConnections.ICAConnectionsRow = connectionsDB.Tables("ICAConnections").Select("ID_ICAConnections = " & ConnectionID)(0)
         Dim Resolution As dataConnections.ICAResolutionRow = connectionsDB.Tables("ICAResolution").Select("ID_ICAResolution = " & ICAConnection("ID_ICAResolution"))(0)
@@ -225,7 +225,7 @@ Module modMain
         ConnectionProperties.fitSessionToWindow = ICAConnection.fitSessionToWindow
     End Sub
 
-    Friend Sub LoadVNCConnectionProperties(ByRef ConnectionProperties As VNCWindow.VNCConnectionOptions)
+    Friend Sub LoadVNCConnectionProperties(ByRef ConnectionProperties As VNCConnectionOptions)
         Dim ConnID, connFolderID As String
         Dim connUsername, connPassword, connDomain As String
         connPassword = String.Empty

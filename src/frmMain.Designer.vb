@@ -1,0 +1,116 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
+        Me.tsMain = New System.Windows.Forms.ToolStrip()
+        Me.splitMain = New System.Windows.Forms.SplitContainer()
+        Me.treeConnections = New System.Windows.Forms.TreeView()
+        Me.imgConnections = New System.Windows.Forms.ImageList(Me.components)
+        Me.tabSessions = New System.Windows.Forms.TabControl()
+        Me.splitMain.Panel1.SuspendLayout()
+        Me.splitMain.Panel2.SuspendLayout()
+        Me.splitMain.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'tsMain
+        '
+        Me.tsMain.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.tsMain.Location = New System.Drawing.Point(0, 0)
+        Me.tsMain.Name = "tsMain"
+        Me.tsMain.Size = New System.Drawing.Size(884, 25)
+        Me.tsMain.TabIndex = 0
+        '
+        'splitMain
+        '
+        Me.splitMain.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.splitMain.FixedPanel = System.Windows.Forms.FixedPanel.Panel1
+        Me.splitMain.Location = New System.Drawing.Point(0, 25)
+        Me.splitMain.Name = "splitMain"
+        '
+        'splitMain.Panel1
+        '
+        Me.splitMain.Panel1.Controls.Add(Me.treeConnections)
+        '
+        'splitMain.Panel2
+        '
+        Me.splitMain.Panel2.Controls.Add(Me.tabSessions)
+        Me.splitMain.Size = New System.Drawing.Size(884, 536)
+        Me.splitMain.SplitterDistance = 217
+        Me.splitMain.TabIndex = 1
+        '
+        'treeConnections
+        '
+        Me.treeConnections.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.treeConnections.HideSelection = False
+        Me.treeConnections.ImageIndex = 0
+        Me.treeConnections.ImageList = Me.imgConnections
+        Me.treeConnections.Location = New System.Drawing.Point(0, 0)
+        Me.treeConnections.Name = "treeConnections"
+        Me.treeConnections.SelectedImageIndex = 0
+        Me.treeConnections.ShowNodeToolTips = True
+        Me.treeConnections.Size = New System.Drawing.Size(217, 536)
+        Me.treeConnections.TabIndex = 0
+        '
+        'imgConnections
+        '
+        Me.imgConnections.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
+        Me.imgConnections.ImageSize = New System.Drawing.Size(16, 16)
+        Me.imgConnections.Images.Add(My.Resources.Resources.RDPIcon)
+        Me.imgConnections.Images.Add(My.Resources.Resources.ICAIcon)
+        Me.imgConnections.Images.Add(My.Resources.Resources.VNCIcon)
+        Me.imgConnections.Images.Add(My.Resources.Resources.Folder)
+        '
+        'tabSessions
+        '
+        Me.tabSessions.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tabSessions.Location = New System.Drawing.Point(0, 0)
+        Me.tabSessions.Name = "tabSessions"
+        Me.tabSessions.SelectedIndex = 0
+        Me.tabSessions.Size = New System.Drawing.Size(663, 536)
+        Me.tabSessions.TabIndex = 0
+        '
+        'frmMain
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(884, 561)
+        Me.Controls.Add(Me.splitMain)
+        Me.Controls.Add(Me.tsMain)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "frmMain"
+        Me.Text = "Universal Desktop Client"
+        Me.splitMain.Panel1.ResumeLayout(False)
+        Me.splitMain.Panel2.ResumeLayout(False)
+        Me.splitMain.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents tsMain As System.Windows.Forms.ToolStrip
+    Friend WithEvents splitMain As System.Windows.Forms.SplitContainer
+    Friend WithEvents treeConnections As System.Windows.Forms.TreeView
+    Friend WithEvents imgConnections As System.Windows.Forms.ImageList
+    Friend WithEvents tabSessions As System.Windows.Forms.TabControl
+End Class

@@ -1,0 +1,68 @@
+Imports System.IO
+
+Public Class StartTests
+
+    <Fact>
+    Public Sub PrepareDatabaseSeedsANewFileAndReadsItBack()
+        Dim path As String = UseDataFile(Nothing)
+        Assert.True(File.Exists(path))
+        Assert.Equal(13, connectionsDB.Tables("RDPResolution").Rows.Count)
+        Assert.Equal(9, connectionsDB.Tables("ICAResolution").Rows.Count)
+        Assert.Equal(6, connectionsDB.Tables("RDPColourDepth").Rows.Count)
+        Assert.Equal(2, connectionsDB.Tables("BrowserProtocol").Rows.Count)
+
+        connectionsDB.Tables("Folder").Rows.Add(Nothing, "Saved folder")
+        SaveDatabase()
+
+        connectionsDB = New dataConnections
+        PrepareDatabase()
+        Assert.Equal(13, connectionsDB.Tables("RDPResolution").Rows.Count)
+        Dim folder As dataConnections.FolderRow = connectionsDB.Tables("Folder").Rows(0)
+        Assert.Equal("Saved folder", folder.Name)
+        Assert.Equal(0, folder.ID_Parent)
+        Dim colourDepth As dataConnections.RDPColourDepthRow = connectionsDB.Tables("RDPColourDepth").Select("ID_RDPColourDepth = 5")(0)
+        Assert.Equal(24, colourDepth.Bits)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateConnectionsListPutsEachConnectionUnderItsFolder()
+        UseDataFile("two.udc")
+        Dim tree As New TreeView
+        UpdateConnectionsList(tree)
+
+        Dim servers As TreeNode = tree.Nodes.Find("Folder1", False)(0)
+        Dim lab As TreeNode = servers.Nodes.Find("Folder2", False)(0)
+        Assert.Equal(3, lab.ImageIndex)
+        Assert.True(servers.IsExpanded)
+        Assert.False(lab.IsExpanded)
+
+        Dim labNames = lab.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text & "|" & n.ImageIndex & "|" & n.ToolTipText).ToList()
+        Assert.Equal({"Lab RDP|0|labrdp:3390 - LAB\labuser", "Pi VNC|2|pi:5900"}, labNames)
+        Assert.Equal("Citrix Srv|1|ica1:1494 - CTX\carol", servers.Nodes(1).Text & "|" & servers.Nodes(1).ImageIndex & "|" & servers.Nodes(1).ToolTipText)
+
+        Dim top = tree.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text & "|" & n.ImageIndex).ToList()
+        Assert.Equal({"Servers|3", "Desk A|0", "Notepad App|1", "Mac VNC|2"}, top)
+        Assert.Equal("Notepad - CTX\dave", tree.Nodes(2).ToolTipText)
+    End Sub
+
+    <Fact>
+    Public Sub MasterPasswordPromptRefusesAWrongPasswordAndAcceptsTheRightOne()
+        UseDataFile(Nothing)
+        AnswerMessages(Sub() mp.SetMasterPassword("s3cret"))
+        mp = New MasterPassword
+
+        Dim prompt As New frmMasterPassword
+        prompt.Show()
+        prompt.txtPassword.Text = "wrong"
+        prompt.cmdOK.PerformClick()
+        Assert.False(prompt.IsDisposed)
+        Assert.True(prompt.lblError.Visible)
+        Assert.Null(mp.Password)
+
+        prompt.txtPassword.Text = "s3cret"
+        prompt.cmdOK.PerformClick()
+        Assert.True(prompt.IsDisposed)
+        Assert.Equal("s3cret", mp.Password)
+    End Sub
+
+End Class
