@@ -259,10 +259,10 @@ Partial Public Class dataConnections
                     ByVal Domain As String,  _
                     ByVal Password As String,  _
                     ByVal savePassword As Boolean,  _
-                    ByVal ID_RDPColourDepth As Short,  _
-                    ByVal ID_RDPResolution As Short,  _
+                    ByVal ID_RDPColourDepth As Integer,  _
+                    ByVal ID_RDPResolution As Integer,  _
                     ByVal useSmartSizing As Boolean,  _
-                    ByVal ID_RDPSound As Short,  _
+                    ByVal ID_RDPSound As Integer,  _
                     ByVal localDrives As Boolean,  _
                     ByVal localPrinters As Boolean,  _
                     ByVal Clipboard As Boolean,  _
@@ -355,13 +355,13 @@ Partial Public Class dataConnections
             MyBase.Columns.Add(Me.columnPassword)
             Me.columnsavePassword = New Global.System.Data.DataColumn("savePassword", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsavePassword)
-            Me.columnID_RDPColourDepth = New Global.System.Data.DataColumn("ID_RDPColourDepth", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnID_RDPColourDepth = New Global.System.Data.DataColumn("ID_RDPColourDepth", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID_RDPColourDepth)
-            Me.columnID_RDPResolution = New Global.System.Data.DataColumn("ID_RDPResolution", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnID_RDPResolution = New Global.System.Data.DataColumn("ID_RDPResolution", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID_RDPResolution)
             Me.columnuseSmartSizing = New Global.System.Data.DataColumn("useSmartSizing", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnuseSmartSizing)
-            Me.columnID_RDPSound = New Global.System.Data.DataColumn("ID_RDPSound", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnID_RDPSound = New Global.System.Data.DataColumn("ID_RDPSound", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID_RDPSound)
             Me.columnlocalDrives = New Global.System.Data.DataColumn("localDrives", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnlocalDrives)
@@ -397,10 +397,10 @@ Partial Public Class dataConnections
             Me.columnDomain.DefaultValue = CType("",String)
             Me.columnPassword.DefaultValue = CType("",String)
             Me.columnsavePassword.DefaultValue = CType(true,Boolean)
-            Me.columnID_RDPColourDepth.DefaultValue = CType(3,Short)
-            Me.columnID_RDPResolution.DefaultValue = CType(12,Short)
+            Me.columnID_RDPColourDepth.DefaultValue = CType(3,Integer)
+            Me.columnID_RDPResolution.DefaultValue = CType(12,Integer)
             Me.columnuseSmartSizing.DefaultValue = CType(true,Boolean)
-            Me.columnID_RDPSound.DefaultValue = CType(2,Short)
+            Me.columnID_RDPSound.DefaultValue = CType(2,Integer)
             Me.columnlocalDrives.DefaultValue = CType(true,Boolean)
             Me.columnlocalPrinters.DefaultValue = CType(true,Boolean)
             Me.columnClipboard.DefaultValue = CType(true,Boolean)

@@ -133,11 +133,12 @@ Partial Public Class dataConnections
             Me.columnID_VNCConnections.AllowDBNull = false
             Me.columnID_VNCConnections.Unique = true
             ' These defaults fill columns a caller leaves unset after NewRow: folder 0, port 5900,
-            ' an empty password, scaling and view-only off, and password saving on. Name, Server
-            ' and inheritCredentials have no default and start as DBNull.
+            ' an empty password, credentials not inherited, scaling and view-only off, and password
+            ' saving on. Name and Server have no default and start as DBNull.
             Me.columnID_Folder.DefaultValue = CType(0,Integer)
             Me.columnPort.DefaultValue = CType(5900,Integer)
             Me.columnPassword.DefaultValue = CType("",String)
+            Me.columninheritCredentials.DefaultValue = CType(false,Boolean)
             Me.columnScaleEnable.DefaultValue = CType(false,Boolean)
             Me.columnViewOnly.DefaultValue = CType(false,Boolean)
             Me.columnsavePassword.DefaultValue = CType(true,Boolean)
@@ -494,10 +495,10 @@ Partial Public Class dataConnections
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ID_RDPColourDepth() As Short
+        Public Property ID_RDPColourDepth() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableRDPConnections.ID_RDPColourDepthColumn),Short)
+                    Return CType(Me(Me.tableRDPConnections.ID_RDPColourDepthColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ID_RDPColourDepth' in table 'RDPConnections' is DBNull.", e)
                 End Try
@@ -509,10 +510,10 @@ Partial Public Class dataConnections
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ID_RDPResolution() As Short
+        Public Property ID_RDPResolution() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableRDPConnections.ID_RDPResolutionColumn),Short)
+                    Return CType(Me(Me.tableRDPConnections.ID_RDPResolutionColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ID_RDPResolution' in table 'RDPConnections' is DBNull.", e)
                 End Try
@@ -539,10 +540,10 @@ Partial Public Class dataConnections
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ID_RDPSound() As Short
+        Public Property ID_RDPSound() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableRDPConnections.ID_RDPSoundColumn),Short)
+                    Return CType(Me(Me.tableRDPConnections.ID_RDPSoundColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ID_RDPSound' in table 'RDPConnections' is DBNull.", e)
                 End Try

@@ -46,8 +46,10 @@ Public Class frmICAConnection
         Select Case currentFormTask
             Case FormTask.NewConnection
 
-                ' AddNew makes the new row Current, which the folder assignment below relies on.
+                ' AddNew appends the new row at the end; MoveLast makes it Current, which the folder
+                ' assignment below relies on.
                 Me.ConnectionsBindingSource.AddNew()
+                Me.ConnectionsBindingSource.MoveLast()
                 lblHeader.Text = "New ICA Connection"
                 cmdOK.Text = "Add new"
 
@@ -262,7 +264,7 @@ Public Class frmICAConnection
 
             Dim currentApp As String
             Dim enumIndex As Integer
-            For enumIndex = 0 To enumItemCount
+            For enumIndex = 0 To enumItemCount - 1
                 currentApp = server.GetEnumNameByIndex(enumHandle, enumIndex)
                 ' Blank names are skipped, and the list is sorted alphabetically before display.
                 If currentApp.Length > 0 Then appList.Add(currentApp)

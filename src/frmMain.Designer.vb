@@ -25,6 +25,14 @@ Partial Class frmMain
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
         Me.tsMain = New System.Windows.Forms.ToolStrip()
+        Me.tsbNewRDP = New System.Windows.Forms.ToolStripButton()
+        Me.tsbNewICA = New System.Windows.Forms.ToolStripButton()
+        Me.tsbNewVNC = New System.Windows.Forms.ToolStripButton()
+        Me.tsbNewFolder = New System.Windows.Forms.ToolStripButton()
+        Me.tsSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.tsbEdit = New System.Windows.Forms.ToolStripButton()
+        Me.tsbCopy = New System.Windows.Forms.ToolStripButton()
+        Me.tsbDelete = New System.Windows.Forms.ToolStripButton()
         Me.splitMain = New System.Windows.Forms.SplitContainer()
         Me.treeConnections = New System.Windows.Forms.TreeView()
         Me.imgConnections = New System.Windows.Forms.ImageList(Me.components)
@@ -36,11 +44,73 @@ Partial Class frmMain
         '
         'tsMain
         '
+        Me.tsMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbNewRDP, Me.tsbNewICA, Me.tsbNewVNC, Me.tsbNewFolder, Me.tsSeparator1, Me.tsbEdit, Me.tsbCopy, Me.tsbDelete})
         Me.tsMain.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.tsMain.Location = New System.Drawing.Point(0, 0)
         Me.tsMain.Name = "tsMain"
         Me.tsMain.Size = New System.Drawing.Size(884, 25)
         Me.tsMain.TabIndex = 0
+        '
+        'tsbNewRDP
+        '
+        Me.tsbNewRDP.Image = My.Resources.Resources._New
+        Me.tsbNewRDP.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbNewRDP.Name = "tsbNewRDP"
+        Me.tsbNewRDP.Size = New System.Drawing.Size(72, 22)
+        Me.tsbNewRDP.Text = "New RDP"
+        '
+        'tsbNewICA
+        '
+        Me.tsbNewICA.Image = My.Resources.Resources._New
+        Me.tsbNewICA.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbNewICA.Name = "tsbNewICA"
+        Me.tsbNewICA.Size = New System.Drawing.Size(72, 22)
+        Me.tsbNewICA.Text = "New ICA"
+        '
+        'tsbNewVNC
+        '
+        Me.tsbNewVNC.Image = My.Resources.Resources._New
+        Me.tsbNewVNC.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbNewVNC.Name = "tsbNewVNC"
+        Me.tsbNewVNC.Size = New System.Drawing.Size(72, 22)
+        Me.tsbNewVNC.Text = "New VNC"
+        '
+        'tsbNewFolder
+        '
+        Me.tsbNewFolder.Image = My.Resources.Resources.Folder
+        Me.tsbNewFolder.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbNewFolder.Name = "tsbNewFolder"
+        Me.tsbNewFolder.Size = New System.Drawing.Size(93, 22)
+        Me.tsbNewFolder.Text = "New folder"
+        '
+        'tsSeparator1
+        '
+        Me.tsSeparator1.Name = "tsSeparator1"
+        Me.tsSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'tsbEdit
+        '
+        Me.tsbEdit.Image = My.Resources.Resources.Edit
+        Me.tsbEdit.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbEdit.Name = "tsbEdit"
+        Me.tsbEdit.Size = New System.Drawing.Size(51, 22)
+        Me.tsbEdit.Text = "Edit"
+        '
+        'tsbCopy
+        '
+        Me.tsbCopy.Image = My.Resources.Resources.Copy
+        Me.tsbCopy.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbCopy.Name = "tsbCopy"
+        Me.tsbCopy.Size = New System.Drawing.Size(51, 22)
+        Me.tsbCopy.Text = "Copy"
+        '
+        'tsbDelete
+        '
+        Me.tsbDelete.Image = My.Resources.Resources.Delete
+        Me.tsbDelete.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbDelete.Name = "tsbDelete"
+        Me.tsbDelete.Size = New System.Drawing.Size(65, 22)
+        Me.tsbDelete.Text = "Delete"
         '
         'splitMain
         '
@@ -113,4 +183,12 @@ Partial Class frmMain
     Friend WithEvents treeConnections As System.Windows.Forms.TreeView
     Friend WithEvents imgConnections As System.Windows.Forms.ImageList
     Friend WithEvents tabSessions As System.Windows.Forms.TabControl
+    Friend WithEvents tsbNewRDP As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbNewICA As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbNewVNC As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbNewFolder As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbCopy As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbDelete As System.Windows.Forms.ToolStripButton
 End Class

@@ -34,9 +34,10 @@ Public Class frmRDPConnection
 
         Select Case currentFormTask
             Case FormTask.NewConnection
-                ' AddNew appends a blank row and makes it Current, so the folder can be set on it
-                ' below.
+                ' AddNew appends a blank row at the end of the list; MoveLast makes it Current, so
+                ' that the folder can be set on it below.
                 ConnectionsBindingSource.AddNew()
+                ConnectionsBindingSource.MoveLast()
                 lblHeader.Text = "New RDP Connection"
                 cmdOK.Text = "Add new"
 
@@ -113,6 +114,11 @@ Public Class frmRDPConnection
         End If
 
         DialogResult = System.Windows.Forms.DialogResult.OK
+        ' A binding writes its control's value to the row when the control loses the focus, so
+        ' the values that ImportRDPFile put in the controls are written here.
+        For Each controlBinding As Binding In Me.ConnectionsBindingSource.CurrencyManager.Bindings
+            controlBinding.WriteValue()
+        Next
         Me.ConnectionsBindingSource.EndEdit()
         Me.DataConnections.AcceptChanges()
     End Sub

@@ -26,6 +26,7 @@ Public Class frmVNCConnection
         Select Case currentFormTask
             Case FormTask.NewConnection
                 ConnectionsBindingSource.AddNew()
+                ConnectionsBindingSource.MoveLast()
                 lblHeader.Text = "New VNC Connection"
                 cmdOK.Text = "Add new"
                 ' A folder ID of 0 means none, so the new row keeps its default folder.
