@@ -147,9 +147,9 @@ Public Class MasterPassword
         Dim pwd As String
         For Each row As DataRow In connectionsDB.Tables("RDPConnections").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CType(row("name"), String))
+                pwd = Decrypt(CType(row("password"), String), PasswordKey(row))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(row("name") & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
                 Else
                     row("password") = Nothing
                 End If
@@ -159,9 +159,9 @@ Public Class MasterPassword
 
         For Each row As DataRow In connectionsDB.Tables("ICAConnections").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CType(row("name"), String))
+                pwd = Decrypt(CType(row("password"), String), PasswordKey(row))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(row("name") & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
                 Else
                     row("password") = Nothing
                 End If
@@ -171,9 +171,9 @@ Public Class MasterPassword
 
         For Each row As DataRow In connectionsDB.Tables("VNCConnections").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CType(row("name"), String))
+                pwd = Decrypt(CType(row("password"), String), PasswordKey(row))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(row("name") & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
                 Else
                     row("password") = Nothing
                 End If
@@ -183,9 +183,9 @@ Public Class MasterPassword
 
         For Each row As DataRow In connectionsDB.Tables("Folder").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CType(row("name"), String))
+                pwd = Decrypt(CType(row("password"), String), PasswordKey(row))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(row("name") & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
                 Else
                     row("password") = Nothing
                 End If
@@ -210,9 +210,9 @@ Public Class MasterPassword
         Dim pwd As String
         For Each row As DataRow In connectionsDB.Tables("RDPConnections").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(row("name") & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(row("name") & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
                 Else
                     row("password") = Nothing
                 End If
@@ -222,9 +222,9 @@ Public Class MasterPassword
 
         For Each row As DataRow In connectionsDB.Tables("ICAConnections").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(row("name") & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(row("name") & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
                 Else
                     row("password") = Nothing
                 End If
@@ -234,9 +234,9 @@ Public Class MasterPassword
 
         For Each row As DataRow In connectionsDB.Tables("VNCConnections").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(row("name") & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(row("name") & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
                 Else
                     row("password") = Nothing
                 End If
@@ -246,9 +246,9 @@ Public Class MasterPassword
 
         For Each row As DataRow In connectionsDB.Tables("Folder").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(row("name") & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(row("name") & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
                 Else
                     row("password") = Nothing
                 End If
@@ -267,22 +267,22 @@ Public Class MasterPassword
         My.Settings.Save()
 
         For Each row As DataRow In connectionsDB.Tables("RDPConnections").Select(Nothing, "Name ASC")
-            row("password") = Nothing
+            row("password") = ""
             row.AcceptChanges()
         Next
 
         For Each row As DataRow In connectionsDB.Tables("ICAConnections").Select(Nothing, "Name ASC")
-            row("password") = Nothing
+            row("password") = ""
             row.AcceptChanges()
         Next
 
         For Each row As DataRow In connectionsDB.Tables("VNCConnections").Select(Nothing, "Name ASC")
-            row("password") = Nothing
+            row("password") = ""
             row.AcceptChanges()
         Next
 
         For Each row As DataRow In connectionsDB.Tables("Folder").Select(Nothing, "Name ASC")
-            row("password") = Nothing
+            row("password") = ""
             row.AcceptChanges()
         Next
 
@@ -305,9 +305,9 @@ Public Class MasterPassword
         Dim pwd As String
         For Each row As DataRow In connectionsDB.Tables("RDPConnections").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(row("name") & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, row("name"))
+                    row("password") = Encrypt(pwd, PasswordKey(row))
                 Else
                     row("password") = Nothing
                 End If
@@ -317,9 +317,9 @@ Public Class MasterPassword
 
         For Each row As DataRow In connectionsDB.Tables("ICAConnections").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(row("name") & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, row("name"))
+                    row("password") = Encrypt(pwd, PasswordKey(row))
                 Else
                     row("password") = Nothing
                 End If
@@ -329,9 +329,9 @@ Public Class MasterPassword
 
         For Each row As DataRow In connectionsDB.Tables("VNCConnections").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(row("name") & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, row("name"))
+                    row("password") = Encrypt(pwd, PasswordKey(row))
                 Else
                     row("password") = Nothing
                 End If
@@ -341,9 +341,9 @@ Public Class MasterPassword
 
         For Each row As DataRow In connectionsDB.Tables("Folder").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(row("name") & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, row("name"))
+                    row("password") = Encrypt(pwd, PasswordKey(row))
                 Else
                     row("password") = Nothing
                 End If
@@ -366,6 +366,20 @@ Public Class MasterPassword
         result2 = rijnHash.Encrypt(sha1Hash.GenerateHash(password))
 
         Return result2
+    End Function
+
+    ''' <summary>
+    ''' The key that a row's password is stored under before the master password's hash is added
+    ''' to it: the one that its form and modMain's loaders use.
+    ''' </summary>
+    Private Function PasswordKey(ByVal row As DataRow) As String
+        Select Case row.Table.TableName
+            Case "Folder"
+                Return row("Name")
+            Case "ICAConnections"
+                If row("IsPublishedApp") Then Return row("PublishedApplication")
+        End Select
+        Return row("Server")
     End Function
 
     Private Function Encrypt(ByVal value As String, ByVal key As String) As String

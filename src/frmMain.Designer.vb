@@ -33,6 +33,8 @@ Partial Class frmMain
         Me.tsbEdit = New System.Windows.Forms.ToolStripButton()
         Me.tsbCopy = New System.Windows.Forms.ToolStripButton()
         Me.tsbDelete = New System.Windows.Forms.ToolStripButton()
+        Me.tsSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.tsbMasterPassword = New System.Windows.Forms.ToolStripButton()
         Me.splitMain = New System.Windows.Forms.SplitContainer()
         Me.treeConnections = New System.Windows.Forms.TreeView()
         Me.imgConnections = New System.Windows.Forms.ImageList(Me.components)
@@ -44,7 +46,7 @@ Partial Class frmMain
         '
         'tsMain
         '
-        Me.tsMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbNewRDP, Me.tsbNewICA, Me.tsbNewVNC, Me.tsbNewFolder, Me.tsSeparator1, Me.tsbEdit, Me.tsbCopy, Me.tsbDelete})
+        Me.tsMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbNewRDP, Me.tsbNewICA, Me.tsbNewVNC, Me.tsbNewFolder, Me.tsSeparator1, Me.tsbEdit, Me.tsbCopy, Me.tsbDelete, Me.tsSeparator2, Me.tsbMasterPassword})
         Me.tsMain.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.tsMain.Location = New System.Drawing.Point(0, 0)
         Me.tsMain.Name = "tsMain"
@@ -111,6 +113,19 @@ Partial Class frmMain
         Me.tsbDelete.Name = "tsbDelete"
         Me.tsbDelete.Size = New System.Drawing.Size(65, 22)
         Me.tsbDelete.Text = "Delete"
+        '
+        'tsSeparator2
+        '
+        Me.tsSeparator2.Name = "tsSeparator2"
+        Me.tsSeparator2.Size = New System.Drawing.Size(6, 25)
+        '
+        'tsbMasterPassword
+        '
+        Me.tsbMasterPassword.Image = My.Resources.Resources.Security
+        Me.tsbMasterPassword.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbMasterPassword.Name = "tsbMasterPassword"
+        Me.tsbMasterPassword.Size = New System.Drawing.Size(128, 22)
+        Me.tsbMasterPassword.Text = "Master password"
         '
         'splitMain
         '
@@ -191,4 +206,6 @@ Partial Class frmMain
     Friend WithEvents tsbEdit As System.Windows.Forms.ToolStripButton
     Friend WithEvents tsbCopy As System.Windows.Forms.ToolStripButton
     Friend WithEvents tsbDelete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbMasterPassword As System.Windows.Forms.ToolStripButton
 End Class

@@ -6,6 +6,8 @@ Public Class frmMain
         ' The stored passwords can only be read once the master password has been given.
         If Not String.IsNullOrEmpty(My.Settings.MasterPassword) Then
             frmMasterPassword.ShowDialog()
+            ' Under Mono a dialog shown while the window loads leaves the window disabled.
+            Me.Enabled = True
         End If
 
         If My.Settings.FormState <> String.Empty Then
@@ -122,6 +124,11 @@ Public Class frmMain
         Dim folder As dataConnections.FolderRow = connectionsDB.Tables("Folder").Rows.Find(e.Node.Tag)
         folder.isExpanded = e.Node.IsExpanded
         SaveDatabase()
+    End Sub
+
+    Private Sub tsbMasterPassword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbMasterPassword.Click
+        Dim wizard As New frmSetMasterPassword
+        wizard.ShowDialog()
     End Sub
 
 End Class

@@ -177,7 +177,7 @@ Module modMain
         Dim Sound As dataConnections.ICASoundQualityRow = connectionsDB.Tables("ICASoundQuality").Select("ID_ICASoundQuality = " & ICAConnection("ID_ICASoundQuality"))(0)
         Dim ColourDepth As dataConnections.ICAColourDepthRow = connectionsDB.Tables("ICAColourDepth").Select("ID_ICAColourDepth = " & ICAConnection("ID_ICAColourDepth"))(0)
         Dim BrowserProtocol As dataConnections.BrowserProtocolRow = connectionsDB.Tables("BrowserProtocol").NewRow()
-        If Not ICAConnection.IsID_BrowserProtocolNull Then BrowserProtocol = connectionsDB.Tables("BrowserProtocol").Select("ID_BrowserProtocol = " & ICAConnection("ID_BrowserProtocol"))(0)
+        If ICAConnection.IsPublishedApp AndAlso Not ICAConnection.IsID_BrowserProtocolNull Then BrowserProtocol = connectionsDB.Tables("BrowserProtocol").Select("ID_BrowserProtocol = " & ICAConnection("ID_BrowserProtocol"))(0)
         Dim inheritCredentials As Boolean = ICAConnection.inheritCredentials
         Dim connFolderID As Integer = IIf(ICAConnection.IsID_FolderNull, 0, ICAConnection.ID_Folder)
         Dim connUsername As String

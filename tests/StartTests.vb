@@ -46,23 +46,25 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub MasterPasswordPromptRefusesAWrongPasswordAndAcceptsTheRightOne()
-        UseDataFile(Nothing)
+    Public Sub MasterPasswordPromptRefusesAWrongPasswordAndOpensTheWindowOnTheRightOne()
+        UseDataFile("two.udc")
         AnswerMessages(Sub() mp.SetMasterPassword("s3cret"))
         mp = New MasterPassword
-
-        Dim prompt As New frmMasterPassword
-        prompt.Show()
-        prompt.txtPassword.Text = "wrong"
-        prompt.cmdOK.PerformClick()
-        Assert.False(prompt.IsDisposed)
-        Assert.True(prompt.lblError.Visible)
-        Assert.Null(mp.Password)
-
-        prompt.txtPassword.Text = "s3cret"
-        prompt.cmdOK.PerformClick()
-        Assert.True(prompt.IsDisposed)
+        Dim refused As Boolean
+        Dim main As frmMain = Nothing
+        WithDialogs(Sub() main = StartMain(),
+                    Sub(f)
+                        Dim prompt As frmMasterPassword = f
+                        prompt.txtPassword.Text = "wrong"
+                        prompt.cmdOK.PerformClick()
+                        refused = prompt.lblError.Visible AndAlso Not prompt.IsDisposed AndAlso mp.Password Is Nothing
+                        prompt.txtPassword.Text = "s3cret"
+                        prompt.cmdOK.PerformClick()
+                    End Sub)
+        Assert.True(refused)
         Assert.Equal("s3cret", mp.Password)
+        Assert.True(main.Enabled)
+        Assert.Equal(4, main.treeConnections.Nodes.Count)
     End Sub
 
 End Class
