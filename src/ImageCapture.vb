@@ -34,6 +34,9 @@ Public Class ImageCapture
 
     Public Sub ScreenToFile(ByVal ctrl As Control)
         'save to a file
+        ' The pixels are copied before the dialog opens, as the dialog covers them until the
+        ' screen is painted again.
+        Dim im As Image = GrabCapture(ctrl)
         Dim sd As New SaveFileDialog()
         With sd
             .AddExtension = True
@@ -41,7 +44,6 @@ Public Class ImageCapture
         End With
 
         If sd.ShowDialog() = DialogResult.OK Then
-            Dim im As Image = GrabCapture(ctrl)
 
             ' FilterIndex is 1-based, so 1 means JPEG and any other value means PNG.
             Dim ff = CType(IIf(sd.FilterIndex = 1, System.Drawing.Imaging.ImageFormat.Jpeg, System.Drawing.Imaging.ImageFormat.Png), System.Drawing.Imaging.ImageFormat)

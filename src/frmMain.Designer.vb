@@ -35,6 +35,11 @@ Partial Class frmMain
         Me.tsbDelete = New System.Windows.Forms.ToolStripButton()
         Me.tsSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.tsbMasterPassword = New System.Windows.Forms.ToolStripButton()
+        Me.tsSeparator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.tsbConnect = New System.Windows.Forms.ToolStripButton()
+        Me.tsbScreenshotFile = New System.Windows.Forms.ToolStripButton()
+        Me.tsbScreenshotClipboard = New System.Windows.Forms.ToolStripButton()
+        Me.tsbPing = New System.Windows.Forms.ToolStripButton()
         Me.splitMain = New System.Windows.Forms.SplitContainer()
         Me.treeConnections = New System.Windows.Forms.TreeView()
         Me.imgConnections = New System.Windows.Forms.ImageList(Me.components)
@@ -46,7 +51,7 @@ Partial Class frmMain
         '
         'tsMain
         '
-        Me.tsMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbNewRDP, Me.tsbNewICA, Me.tsbNewVNC, Me.tsbNewFolder, Me.tsSeparator1, Me.tsbEdit, Me.tsbCopy, Me.tsbDelete, Me.tsSeparator2, Me.tsbMasterPassword})
+        Me.tsMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbNewRDP, Me.tsbNewICA, Me.tsbNewVNC, Me.tsbNewFolder, Me.tsSeparator1, Me.tsbEdit, Me.tsbCopy, Me.tsbDelete, Me.tsSeparator2, Me.tsbMasterPassword, Me.tsSeparator3, Me.tsbConnect, Me.tsbScreenshotFile, Me.tsbScreenshotClipboard, Me.tsbPing})
         Me.tsMain.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.tsMain.Location = New System.Drawing.Point(0, 0)
         Me.tsMain.Name = "tsMain"
@@ -126,6 +131,41 @@ Partial Class frmMain
         Me.tsbMasterPassword.Name = "tsbMasterPassword"
         Me.tsbMasterPassword.Size = New System.Drawing.Size(128, 22)
         Me.tsbMasterPassword.Text = "Master password"
+        '
+        'tsSeparator3
+        '
+        Me.tsSeparator3.Name = "tsSeparator3"
+        Me.tsSeparator3.Size = New System.Drawing.Size(6, 25)
+        '
+        'tsbConnect
+        '
+        Me.tsbConnect.Image = My.Resources.Resources.Load
+        Me.tsbConnect.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbConnect.Name = "tsbConnect"
+        Me.tsbConnect.Size = New System.Drawing.Size(72, 22)
+        Me.tsbConnect.Text = "Connect"
+        '
+        'tsbScreenshotFile
+        '
+        Me.tsbScreenshotFile.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.tsbScreenshotFile.Name = "tsbScreenshotFile"
+        Me.tsbScreenshotFile.Size = New System.Drawing.Size(126, 22)
+        Me.tsbScreenshotFile.Text = "Screenshot to file"
+        '
+        'tsbScreenshotClipboard
+        '
+        Me.tsbScreenshotClipboard.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.tsbScreenshotClipboard.Name = "tsbScreenshotClipboard"
+        Me.tsbScreenshotClipboard.Size = New System.Drawing.Size(161, 22)
+        Me.tsbScreenshotClipboard.Text = "Screenshot to clipboard"
+        '
+        'tsbPing
+        '
+        Me.tsbPing.Image = My.Resources.Resources.Tools
+        Me.tsbPing.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbPing.Name = "tsbPing"
+        Me.tsbPing.Size = New System.Drawing.Size(51, 22)
+        Me.tsbPing.Text = "Ping"
         '
         'splitMain
         '
@@ -208,4 +248,9 @@ Partial Class frmMain
     Friend WithEvents tsbDelete As System.Windows.Forms.ToolStripButton
     Friend WithEvents tsSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents tsbMasterPassword As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbConnect As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbScreenshotFile As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbScreenshotClipboard As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbPing As System.Windows.Forms.ToolStripButton
 End Class

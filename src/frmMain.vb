@@ -131,4 +131,59 @@ Public Class frmMain
         wizard.ShowDialog()
     End Sub
 
+    Private Sub tsbConnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbConnect.Click
+        Connect(treeConnections.SelectedNode)
+    End Sub
+
+    Private Sub treeConnections_NodeMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles treeConnections.NodeMouseDoubleClick
+        Connect(e.Node)
+    End Sub
+
+    ''' <summary>Opens a tab, named after the connection, with a session window of its kind.</summary>
+    Private Sub Connect(ByVal node As TreeNode)
+        If node Is Nothing OrElse node.ImageIndex = 3 Then Exit Sub
+        Dim session As Object = Nothing
+        Select Case node.ImageIndex
+            Case 0
+                session = New RDPWindow(node.Tag)
+            Case 1
+                session = New ICAWindow(node.Tag)
+            Case 2
+                session = New VNCWindow(node.Tag)
+        End Select
+        Dim page As New TabPage(node.Text)
+        tabSessions.TabPages.Add(page)
+        tabSessions.SelectedTab = page
+        page.Controls.Add(session)
+        session.Connect()
+    End Sub
+
+    ''' <summary>The session window of the selected tab, or Nothing when no session is open.</summary>
+    Private Function SelectedSession() As Control
+        If tabSessions.SelectedTab Is Nothing Then Return Nothing
+        Return tabSessions.SelectedTab.Controls(0)
+    End Function
+
+    Private Sub tsbScreenshotFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbScreenshotFile.Click
+        If SelectedSession() IsNot Nothing Then
+            Dim capture As New ImageCapture
+            capture.ScreenToFile(SelectedSession())
+        End If
+    End Sub
+
+    Private Sub tsbScreenshotClipboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbScreenshotClipboard.Click
+        If SelectedSession() IsNot Nothing Then
+            Dim capture As New ImageCapture
+            capture.ScreenToClipboard(SelectedSession())
+        End If
+    End Sub
+
+    Private Sub tsbPing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPing.Click
+        Dim node As TreeNode = treeConnections.SelectedNode
+        If node Is Nothing OrElse node.ImageIndex = 3 Then Exit Sub
+        Dim server As String = connectionsDB.Tables(nodeTables(node.ImageIndex)).Rows.Find(node.Tag)("Server").ToString
+        Dim result As PingHost.PingResult = New PingHost(server).Result
+        MsgBox("Address: " & result.Address & vbCrLf & "Status: " & result.Status & vbCrLf & "Time: " & result.Time & " ms", MsgBoxStyle.Information, "Universal Desktop Client")
+    End Sub
+
 End Class

@@ -1,11 +1,12 @@
 ' STAND-IN: a plain replacement for the ICA client's ActiveX control (AxWFICALib.AxICAClient),
 ' which cannot be had here. It holds only the members that galrotra calls. As the ICA browser it
 ' answers EnumerateApplications from the text file that the environment variable ICA_BROWSER_FILE
-' names: one published application a line, written "browser address<TAB>application name".
+' names: one published application a line, written "browser address<TAB>application name". On
+' Connect it paints what it was handed instead of connecting.
 Namespace AxWFICALib
 
     Public Class AxICAClient
-        Inherits Control
+        Inherits ClientStandIns.SessionStandIn
 
         Private ReadOnly enumerations As New List(Of List(Of String))
 
@@ -15,6 +16,47 @@ Namespace AxWFICALib
         Public Property HttpBrowserAddress As String
         Public Property LocHTTPBrowserAddress As String
         Public Property BrowserProtocol As String
+        Public Property Address As String
+        Public Property InitialProgram As String
+        Public Property ICAPortNumber As Integer
+        Public Property Username As String
+        Public Property Domain As String
+        Public Property Password As String
+        Public Property DesiredHRes As Integer
+        Public Property DesiredVRes As Integer
+        Public Property DesiredColor As Integer
+        Public Property ClientAudio As Boolean
+        Public Property AudioBandwidthLimit As Integer
+        Public Property TWIMode As Boolean
+
+        Private fullScreen, scaledToFit As Boolean
+
+        Public Sub FullScreenWindow()
+            fullScreen = True
+        End Sub
+
+        Public Sub ScaleToFit()
+            scaledToFit = True
+        End Sub
+
+        Public Sub Connect()
+            ShowSession()
+        End Sub
+
+        Protected Overrides Function Describe() As IEnumerable(Of String)
+            Dim target As String
+            If InitialProgram IsNot Nothing AndAlso InitialProgram.StartsWith("#") Then
+                target = "published application " & InitialProgram.Substring(1) & " from browser " &
+                         If(BrowserProtocol = "HTTPonTCP", HttpBrowserAddress, TCPBrowserAddress) & " (" & BrowserProtocol & ")"
+            Else
+                target = Address & ":" & ICAPortNumber
+            End If
+            Return {"ICA session to " & target,
+                    "User: " & Domain & "\" & Username & ", password " & Given(Password),
+                    "Size: " & If(TWIMode, "seamless", If(fullScreen, "full screen", DesiredHRes & " x " & DesiredVRes)) & If(scaledToFit, ", scaled to fit", ""),
+                    "Colour: " & {"", "16 colours", "256 colours", "", "high colour", "", "", "", "true colour"}(DesiredColor),
+                    "Sound: " & If(ClientAudio, {"high", "medium", "low"}(AudioBandwidthLimit) & " quality", "none")}
+        End Function
 
         ''' <summary>
         ''' Lists the applications that the browser set for the chosen protocol publishes, and

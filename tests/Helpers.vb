@@ -60,6 +60,10 @@ Module Helpers
 
     ''' <summary>Starts the main window, as the program does, on the data set up before.</summary>
     Friend Function StartMain() As frmMain
+        ' The windows of earlier tests go, as a new program has none.
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
         connectionsDB = New dataConnections
         Dim main As New frmMain
         main.Show()
@@ -88,6 +92,14 @@ Module Helpers
         End If
         For Each b As Binding In control.DataBindings
             b.WriteValue()
+        Next
+    End Sub
+
+    ''' <summary>Lets the X server show and paint the windows, as it has before a user clicks.</summary>
+    Friend Sub Settle()
+        For i As Integer = 1 To 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
         Next
     End Sub
 

@@ -1,0 +1,49 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class VNCWindow
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.vncClient = New VncSharp.RemoteDesktop()
+        Me.SuspendLayout()
+        '
+        'vncClient
+        '
+        Me.vncClient.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.vncClient.Location = New System.Drawing.Point(0, 0)
+        Me.vncClient.Name = "vncClient"
+        Me.vncClient.Size = New System.Drawing.Size(640, 480)
+        Me.vncClient.TabIndex = 0
+        '
+        'VNCWindow
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScroll = True
+        Me.Controls.Add(Me.vncClient)
+        Me.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Name = "VNCWindow"
+        Me.Size = New System.Drawing.Size(640, 480)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents vncClient As VncSharp.RemoteDesktop
+End Class
