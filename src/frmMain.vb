@@ -165,16 +165,18 @@ Public Class frmMain
     End Function
 
     Private Sub tsbScreenshotFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbScreenshotFile.Click
-        If SelectedSession() IsNot Nothing Then
+        Dim session As Control = SelectedSession()
+        If session IsNot Nothing Then
             Dim capture As New ImageCapture
-            capture.ScreenToFile(SelectedSession())
+            capture.ScreenToFile(session)
         End If
     End Sub
 
     Private Sub tsbScreenshotClipboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbScreenshotClipboard.Click
-        If SelectedSession() IsNot Nothing Then
+        Dim session As Control = SelectedSession()
+        If session IsNot Nothing Then
             Dim capture As New ImageCapture
-            capture.ScreenToClipboard(SelectedSession())
+            capture.ScreenToClipboard(session)
         End If
     End Sub
 
