@@ -1,5 +1,11 @@
 Public Class frmMasterPassword
 
+    Private Sub frmMasterPassword_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' As the CancelButton, cmdCancel was given DialogResult Cancel, which closes the prompt
+        ' whatever cmdCancel_Click is answered: only its Yes may end the prompt.
+        cmdCancel.DialogResult = Windows.Forms.DialogResult.None
+    End Sub
+
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
 
         ' Esc also runs this, as cmdCancel is the CancelButton.
@@ -10,6 +16,7 @@ Public Class frmMasterPassword
             'If the user has elected to exit, so be it.
             End
         End If
+        txtPassword.Focus()
 
     End Sub
 

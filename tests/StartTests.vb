@@ -67,4 +67,33 @@ Public Class StartTests
         Assert.Equal(4, main.treeConnections.Nodes.Count)
     End Sub
 
+    <Fact>
+    Public Sub CancellingThePromptAndAnsweringNoKeepsThePromptOpen()
+        UseDataFile("two.udc")
+        AnswerMessages(Sub() mp.SetMasterPassword("s3cret"))
+        mp = New MasterPassword
+        Dim asked As List(Of String) = Nothing
+        Dim ready As Boolean
+        WithDialogs(Sub() StartMain(),
+                    Sub(f)
+                        ' The question is answered by AnswerMessages.
+                        Dim prompt As frmMasterPassword = TryCast(f, frmMasterPassword)
+                        If prompt Is Nothing Then Exit Sub
+                        ' Each step is a message of the prompt's loop, as a click is, and a
+                        ' closed prompt's loop takes no more.
+                        prompt.BeginInvoke(Sub()
+                                               prompt.cmdCancel.Select()
+                                               asked = AnswerMessages(Sub() prompt.cmdCancel.PerformClick(), DialogResult.No)
+                                               prompt.BeginInvoke(Sub()
+                                                                      ready = prompt.Visible AndAlso prompt.ActiveControl Is prompt.txtPassword
+                                                                      prompt.txtPassword.Text = "s3cret"
+                                                                      prompt.cmdOK.PerformClick()
+                                                                  End Sub)
+                                           End Sub)
+                    End Sub)
+        Assert.Contains("will close", asked.Single())
+        Assert.True(ready)
+        Assert.Equal("s3cret", mp.Password)
+    End Sub
+
 End Class
