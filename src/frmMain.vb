@@ -183,7 +183,14 @@ Public Class frmMain
     Private Sub tsbPing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPing.Click
         Dim node As TreeNode = treeConnections.SelectedNode
         If node Is Nothing OrElse node.ImageIndex = 3 Then Exit Sub
-        Dim server As String = connectionsDB.Tables(nodeTables(node.ImageIndex)).Rows.Find(node.Tag)("Server").ToString
+        Dim row As DataRow = connectionsDB.Tables(nodeTables(node.ImageIndex)).Rows.Find(node.Tag)
+        Dim server As String = row("Server").ToString
+        ' A published application has no server: its session goes to the browser of its protocol.
+        If node.ImageIndex = 1 AndAlso row("IsPublishedApp") Then
+            Dim app As New ICAConnectionProperties With {.connectionID = node.Tag}
+            LoadICAConnectionProperties(app)
+            server = If(app.BrowserProtocol = "HTTPonTCP", app.httpBrowserAddress, app.tcpBrowserAddress)
+        End If
         Dim result As PingHost.PingResult = New PingHost(server).Result
         MsgBox("Address: " & result.Address & vbCrLf & "Status: " & result.Status & vbCrLf & "Time: " & result.Time & " ms", MsgBoxStyle.Information, "Universal Desktop Client")
     End Sub

@@ -80,4 +80,17 @@ Public Class SessionTests
         Assert.Equal("no-such-host.invalid", failed.Address)
     End Sub
 
+    <Fact>
+    Public Sub PingOnAPublishedApplicationPingsTheBrowserAddressOfItsProtocol()
+        UseDataFile("two.udc")
+        Dim main As frmMain = StartMain()
+        SelectNode(main, "Notepad App")
+        Dim udp As String = AnswerMessages(Sub() main.tsbPing.PerformClick()).Single()
+        connectionsDB.Tables("ICAConnections").Rows.Find(2)("ID_BrowserProtocol") = 2
+        Dim http As String = AnswerMessages(Sub() main.tsbPing.PerformClick()).Single()
+        Assert.StartsWith("Address: browser1" & vbCrLf, udp)
+        Assert.DoesNotContain("Success", udp)
+        Assert.StartsWith("Address: ica" & vbCrLf, http)
+    End Sub
+
 End Class
