@@ -28,7 +28,7 @@ Public Class frmFolder
             txtName.Text = folder.Name
             txtUsername.Text = folder.Username
             txtDomain.Text = folder.Domain
-            If folder.Password.Length > 0 Then
+            If folder("Password").ToString.Length > 0 Then
                 txtPassword.Text = Decrypt(folder.Password, folder.Name)
             End If
             lblHeader.Text = "Edit Folder"

@@ -82,14 +82,14 @@ Public Class frmICAConnection
                     lstApplication.SelectedIndex = lstApplication.FindString(connectionRow("publishedApplication"))
 
 
-                    If connectionRow.Password.ToString.Length > 0 Then
+                    If connectionRow("Password").ToString.Length > 0 Then
                         ' The stored password is encrypted with the published application name as
                         ' key, so it decrypts only while that name is unchanged.
                         txtPassword.Text = Decrypt(connectionRow.Password, connectionRow.PublishedApplication.ToString)
                     End If
 
                 Else
-                    If connectionRow.Password.ToString.Length > 0 Then
+                    If connectionRow("Password").ToString.Length > 0 Then
                         ' Plain server connections use the server name as the password key, so
                         ' renaming the server without re-saving the password leaves it
                         ' undecryptable.
@@ -121,12 +121,12 @@ Public Class frmICAConnection
                     cmdGetApplications_Click(Me, New System.EventArgs)
                     lstApplication.SelectedIndex = lstApplication.FindString(connectionRow("publishedApplication"))
 
-                    If connectionRow.Password.ToString.Length > 0 Then
+                    If connectionRow("Password").ToString.Length > 0 Then
                         txtPassword.Text = Decrypt(connectionRow.Password, connectionRow.PublishedApplication.ToString)
                     End If
 
                 Else
-                    If connectionRow.Password.ToString.Length > 0 Then
+                    If connectionRow("Password").ToString.Length > 0 Then
                         txtPassword.Text = Decrypt(connectionRow.Password, connectionRow.Server.ToString)
                     End If
                 End If
@@ -157,6 +157,12 @@ Public Class frmICAConnection
     End Sub
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+        ' A published application is chosen from the list that Get Applications fills; until one
+        ' is, the form stays open.
+        If radPublishedApp.Checked AndAlso lstApplication.SelectedItem Is Nothing Then
+            MsgBox("Choose the published application from the list. Get Applications lists what the browser offers.", vb.MsgBoxStyle.Exclamation, "Universal Desktop Client")
+            Exit Sub
+        End If
         Dim rowView As DataRowView = CType(Me.ConnectionsBindingSource.Current, DataRowView)
         Dim connectionRow As DataConnections.ICAConnectionsRow = CType(rowView.Row, galrotra.dataConnections.ICAConnectionsRow)
 
@@ -166,7 +172,7 @@ Public Class frmICAConnection
             connectionRow.ID_BrowserProtocol = lstProtocol.SelectedValue
             connectionRow.PublishedApplication = lstApplication.SelectedItem.ToString
 
-            If txtPassword.TextLength = 0 Then
+            If txtPassword.TextLength = 0 OrElse Not chkStorePassword.Checked Then
                 connectionRow.Password = ""
             Else
                 ' The key must match the one used at load: the application name here, the server
@@ -178,7 +184,7 @@ Public Class frmICAConnection
 
             ' Protocol ID 0 marks a plain server connection with no browser.
             connectionRow.ID_BrowserProtocol = 0
-            If txtPassword.TextLength = 0 Then
+            If txtPassword.TextLength = 0 OrElse Not chkStorePassword.Checked Then
                 connectionRow.Password = ""
             Else
                 connectionRow.Password = Encrypt(txtPassword.Text, connectionRow.Server)

@@ -103,9 +103,9 @@ Public Class frmRDPConnection
         Dim drv As DataRowView = ConnectionsBindingSource.Current
         Dim dr As DataRow = drv.Row
 
-        If txtPassword.TextLength = 0 Then
-            ' An empty password is stored as an empty string, which the load path skips instead of
-            ' decrypting.
+        If txtPassword.TextLength = 0 OrElse Not chkStorePassword.Checked Then
+            ' An empty password, or one that is not to be remembered, is stored as an empty string,
+            ' which the load path skips instead of decrypting.
             dr("Password") = ""
         Else
             ' The row's current server value is the key here, so a later change of server needs

@@ -39,7 +39,7 @@ Public Class frmVNCConnection
                 ' Nothing and reading Row throws.
                 ConnectionsBindingSource.Filter = "ID_VNCConnections = " & currentConnectionID
                 Dim currentRow As dataConnections.VNCConnectionsRow = CType(CType(ConnectionsBindingSource.Current, DataRowView).Row, dataConnections.VNCConnectionsRow)
-                If currentRow.Password.ToString().Length > 0 Then
+                If currentRow("Password").ToString().Length > 0 Then
                     ' The server name is passed as the key, so it must be the same value given to
                     ' Encrypt when saving.
                     txtPassword.Text = Decrypt(currentRow.Password, currentRow.Server)
@@ -49,7 +49,7 @@ Public Class frmVNCConnection
             Case FormTask.CopyConnection
                 ConnectionsBindingSource.Filter = "ID_VNCConnections = " & currentConnectionID
                 Dim currentRow As dataConnections.VNCConnectionsRow = CType(CType(ConnectionsBindingSource.Current, DataRowView).Row, dataConnections.VNCConnectionsRow)
-                If currentRow.Password.ToString().Length > 0 Then
+                If currentRow("Password").ToString().Length > 0 Then
                     txtPassword.Text = Decrypt(currentRow.Password, currentRow.Server)
                 End If
                 lblHeader.Text = "New VNC Connection"
@@ -59,8 +59,9 @@ Public Class frmVNCConnection
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         Dim currentRow As dataConnections.VNCConnectionsRow = CType(CType(ConnectionsBindingSource.Current, DataRowView).Row, dataConnections.VNCConnectionsRow)
-        ' An empty box saves an empty string, which Load leaves blank rather than decrypting.
-        If txtPassword.TextLength = 0 Then
+        ' An empty box, or a password that is not to be remembered, saves an empty string, which
+        ' Load leaves blank rather than decrypting.
+        If txtPassword.TextLength = 0 OrElse Not chkStorePassword.Checked Then
             currentRow.Password = ""
         Else
             currentRow.Password = Encrypt(txtPassword.Text, currentRow.Server)

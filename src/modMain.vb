@@ -129,19 +129,20 @@ Module modMain
         Dim Sound As dataConnections.RDPSoundRow = connectionsDB.Tables("RDPSound").Select("ID_RDPSound = " & RDPConnection.ID_RDPSound)(0)
         Dim ColourDepth As dataConnections.RDPColourDepthRow = connectionsDB.Tables("RDPColourDepth").Select("ID_RDPColourDepth = " & RDPConnection.ID_RDPColourDepth)(0)
         Dim inheritCredentials As Boolean = RDPConnection.inheritCredentials
-        Dim connFolderID As Integer = IIf(RDPConnection.IsID_FolderNull, 0, RDPConnection.ID_Folder)
+        Dim connFolderID As Integer = If(RDPConnection.IsID_FolderNull, 0, RDPConnection.ID_Folder)
+        If connFolderID = 0 Then inheritCredentials = False
         Dim connUsername As String
         Dim connPassword As String
         Dim connDomain As String
         If inheritCredentials Then
             Dim Folder As dataConnections.FolderRow = connectionsDB.Tables("Folder").Select("ID_Folder = " & connFolderID)(0)
-            connUsername = IIf(Folder.IsUsernameNull, Nothing, Folder.Username)
-            connPassword = IIf(Folder.IsPasswordNull() OrElse Folder.Password.Length <= 0, String.Empty, Decrypt(Folder.Password, Folder.Name))
-            connDomain = IIf(Folder.IsDomainNull, Nothing, Folder.Domain)
+            connUsername = If(Folder.IsUsernameNull, Nothing, Folder.Username)
+            connPassword = If(Folder.IsPasswordNull() OrElse Folder.Password.Length <= 0, String.Empty, Decrypt(Folder.Password, Folder.Name))
+            connDomain = If(Folder.IsDomainNull, Nothing, Folder.Domain)
         Else
-            connUsername = IIf(RDPConnection.IsUsernameNull, Nothing, RDPConnection.Username)
-            connPassword = IIf(RDPConnection.IsPasswordNull OrElse RDPConnection.Password.Length <= 0, String.Empty, Decrypt(RDPConnection.Password, RDPConnection.Server))
-            connDomain = IIf(RDPConnection.IsDomainNull, Nothing, RDPConnection.Domain)
+            connUsername = If(RDPConnection.IsUsernameNull, Nothing, RDPConnection.Username)
+            connPassword = If(RDPConnection.IsPasswordNull OrElse RDPConnection.Password.Length <= 0, String.Empty, Decrypt(RDPConnection.Password, RDPConnection.Server))
+            connDomain = If(RDPConnection.IsDomainNull, Nothing, RDPConnection.Domain)
         End If
         ConnectionProperties.Name = RDPConnection.Name
         ConnectionProperties.folderID = connFolderID
@@ -179,17 +180,18 @@ Module modMain
         Dim BrowserProtocol As dataConnections.BrowserProtocolRow = connectionsDB.Tables("BrowserProtocol").NewRow()
         If ICAConnection.IsPublishedApp AndAlso Not ICAConnection.IsID_BrowserProtocolNull Then BrowserProtocol = connectionsDB.Tables("BrowserProtocol").Select("ID_BrowserProtocol = " & ICAConnection("ID_BrowserProtocol"))(0)
         Dim inheritCredentials As Boolean = ICAConnection.inheritCredentials
-        Dim connFolderID As Integer = IIf(ICAConnection.IsID_FolderNull, 0, ICAConnection.ID_Folder)
+        Dim connFolderID As Integer = If(ICAConnection.IsID_FolderNull, 0, ICAConnection.ID_Folder)
+        If connFolderID = 0 Then inheritCredentials = False
         Dim connUsername As String
         Dim connPassword As String
         Dim connDomain As String
         If inheritCredentials Then
             Dim Folder As dataConnections.FolderRow = connectionsDB.Tables("Folder").Select("ID_Folder = " & connFolderID)(0)
-            connUsername = IIf(Folder.IsUsernameNull, Nothing, Folder.Username)
-            connPassword = IIf(Folder.IsPasswordNull() OrElse Folder.Password.Length <= 0, String.Empty, Decrypt(Folder.Password, Folder.Name))
-            connDomain = IIf(Folder.IsDomainNull, Nothing, Folder.Domain)
+            connUsername = If(Folder.IsUsernameNull, Nothing, Folder.Username)
+            connPassword = If(Folder.IsPasswordNull() OrElse Folder.Password.Length <= 0, String.Empty, Decrypt(Folder.Password, Folder.Name))
+            connDomain = If(Folder.IsDomainNull, Nothing, Folder.Domain)
         Else
-            connUsername = IIf(ICAConnection.IsUsernameNull, Nothing, ICAConnection.Username)
+            connUsername = If(ICAConnection.IsUsernameNull, Nothing, ICAConnection.Username)
             If Not ICAConnection.IsPasswordNull() AndAlso ICAConnection.Password.Length > 0 Then
                 If ICAConnection.IsPublishedApp Then
                     connPassword = Decrypt(ICAConnection.Password, ICAConnection.PublishedApplication)
@@ -199,7 +201,7 @@ Module modMain
             Else
                 connPassword = ""
             End If
-            connDomain = IIf(ICAConnection.IsDomainNull, Nothing, ICAConnection.Domain)
+            connDomain = If(ICAConnection.IsDomainNull, Nothing, ICAConnection.Domain)
         End If
         ConnectionProperties.Name = ICAConnection.Name
         ConnectionProperties.isPublishedApp = ICAConnection.IsPublishedApp
@@ -234,13 +236,13 @@ Module modMain
         ConnID = ConnectionProperties.connectionID
         Dim item As dataConnections.VNCConnectionsRow = connectionsDB.Tables("VNCConnections").Select("ID_VNCConnections = " & ConnID)(0)
         Dim inheritCredentials As Boolean = item.inheritCredentials
-        Dim Folder As Integer = IIf(item.IsID_FolderNull, 0, item.ID_Folder)
+        Dim Folder As Integer = If(item.IsID_FolderNull, 0, item.ID_Folder)
         If Folder = 0 Then inheritCredentials = False
         If inheritCredentials Then
             Dim FolderRow As dataConnections.FolderRow = connectionsDB.Tables("Folder").Select("ID_Folder = " & Folder)(0)
-            connPassword = IIf(FolderRow.IsPasswordNull() OrElse FolderRow.Password.Length <= 0, String.Empty, Decrypt(FolderRow.Password, FolderRow.Name))
+            connPassword = If(FolderRow.IsPasswordNull() OrElse FolderRow.Password.Length <= 0, String.Empty, Decrypt(FolderRow.Password, FolderRow.Name))
         Else
-            connPassword = IIf(item.IsPasswordNull() OrElse item.Password.Length <= 0, String.Empty, Decrypt(item.Password, item.Server))
+            connPassword = If(item.IsPasswordNull() OrElse item.Password.Length <= 0, String.Empty, Decrypt(item.Password, item.Server))
         End If
         ConnectionProperties.Server = item.Server
         ConnectionProperties.Password = connPassword
@@ -264,7 +266,7 @@ Module modMain
             With RDPConnection
                 .Text = item.Name
                 .Tag = item.ID_RDPConnections
-                If item.inheritCredentials Then
+                If item.inheritCredentials AndAlso item.ID_Folder <> 0 Then
                     Dim Folder As dataConnections.FolderRow = connectionsDB.Tables("Folder").Select("ID_Folder = " & item.ID_Folder)(0)
                     .ToolTipText = item.Server & ":" & item.Port & " - " & Folder.Domain & "\" & Folder.Username
                 Else
@@ -288,12 +290,12 @@ Module modMain
             With ICAConnection
                 .Text = item.Name
                 .Tag = item.ID_ICAConnections
-                If item.IsPublishedApp And item.inheritCredentials Then
+                If item.IsPublishedApp And item.inheritCredentials And item.ID_Folder <> 0 Then
                     Dim Folder As dataConnections.FolderRow = connectionsDB.Tables("Folder").Select("ID_Folder = " & item.ID_Folder)(0)
                     .ToolTipText = item.PublishedApplication & " - " & Folder.Domain & "\" & Folder.Username
-                ElseIf item.IsPublishedApp And Not item.inheritCredentials Then
+                ElseIf item.IsPublishedApp Then
                     .ToolTipText = item.PublishedApplication & " - " & item.Domain & "\" & item.Username
-                ElseIf Not item.IsPublishedApp And item.inheritCredentials Then
+                ElseIf Not item.IsPublishedApp And item.inheritCredentials And item.ID_Folder <> 0 Then
                     Dim Folder As dataConnections.FolderRow = connectionsDB.Tables("Folder").Select("ID_Folder = " & item.ID_Folder)(0)
                     .ToolTipText = item.Server & ":" & item.Port & " - " & Folder.Domain & "\" & Folder.Username
                 Else

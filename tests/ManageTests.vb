@@ -32,6 +32,13 @@ Public Class ManageTests
         Assert.Equal(2, row("ID_Folder"))
         Assert.Equal("vpw", Decrypt(row("Password"), "labvnc2"))
         SelectNode(main, "Lab VNC 2")
+        WithDialogs(Sub() main.tsbEdit.PerformClick(),
+                    Sub(f)
+                        Dim form As frmVNCConnection = f
+                        Enter(form.chkStorePassword, False)
+                        form.cmdOK.PerformClick()
+                    End Sub)
+        Assert.Equal("", ReadBack("VNCConnections", "Name = 'Lab VNC 2'").Single()("Password"))
 
         WithDialogs(Sub() main.tsbNewRDP.PerformClick(), Sub(f) CType(f, frmRDPConnection).cmdCancel.PerformClick())
         Assert.Equal(2, connectionsDB.Tables("RDPConnections").Rows.Count)
@@ -47,15 +54,26 @@ Public Class ManageTests
         Dim main As frmMain = StartMain()
         SelectNode(main, "Notepad App")
         Dim shown As String = Nothing
+        Dim said As List(Of String) = Nothing
+        Dim stayed As Boolean
         WithDialogs(Sub() main.tsbEdit.PerformClick(),
                     Sub(f)
                         Dim form As frmICAConnection = f
                         shown = String.Join("|", form.lstColourDepth.Text, form.lstResolution.Text, form.lstSound.Text, form.lstProtocol.Text, form.txtTCPBrowser.Text, form.lstApplication.Text, form.txtPassword.Text, form.txtUsername.Text)
                         Enter(form.lstColourDepth, 1)
+                        ' Another protocol empties the list: OK then asks for an application.
+                        Enter(form.lstProtocol, 2)
+                        said = AnswerMessages(Sub() form.cmdOK.PerformClick())
+                        ' A result set by the click would close the form once the click is handled.
+                        stayed = form.DialogResult = DialogResult.None
+                        Enter(form.lstProtocol, 1)
+                        form.cmdGetApplications.PerformClick()
                         form.lstApplication.SelectedItem = "Excel"
                         form.cmdOK.PerformClick()
                     End Sub)
         Assert.Equal("High colour|800 x 600|Low|TCP/IP|browser1|Notepad|apw|dave", shown)
+        Assert.Contains("Choose the published application", said.Single())
+        Assert.True(stayed)
         Dim row As DataRow = ReadBack("ICAConnections", "ID_ICAConnections = 2").Single()
         Assert.Equal(1, row("ID_ICAColourDepth"))
         Assert.Equal("Excel", row("PublishedApplication"))
@@ -136,6 +154,27 @@ Public Class ManageTests
         SelectNode(main, "Inner")
         main.treeConnections.SelectedNode.Expand()
         Assert.True(ReadBack("Folder", "Name = 'Inner'").Single()("isExpanded"))
+
+        ' At the top there is no folder to inherit from: the connection keeps its own credentials.
+        main.treeConnections.SelectedNode = Nothing
+        WithDialogs(Sub() main.tsbNewRDP.PerformClick(),
+                    Sub(f)
+                        Dim form As frmRDPConnection = f
+                        Enter(form.txtName, "Top")
+                        Enter(form.txtServerName, "top")
+                        Enter(form.txtUsername, "tu")
+                        Enter(form.chkInheritCredentials, True)
+                        form.cmdOK.PerformClick()
+                    End Sub)
+        SelectNode(main, "Top")
+        Assert.Equal("top:3389 - \tu", main.treeConnections.SelectedNode.ToolTipText)
+        properties = New RDPConnectionProperties With {.connectionID = main.treeConnections.SelectedNode.Tag}
+        LoadRDPConnectionProperties(properties)
+        Assert.Equal("tu", properties.Username)
+        connectionsDB.Tables("ICAConnections").Rows.Find(2)("inheritCredentials") = True
+        Dim app As New ICAConnectionProperties With {.connectionID = 2}
+        LoadICAConnectionProperties(app)
+        Assert.Equal("dave", app.Username)
     End Sub
 
     <Fact>

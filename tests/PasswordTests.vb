@@ -42,6 +42,22 @@ Public Class PasswordTests
     End Sub
 
     <Fact>
+    Public Sub APasswordThatNoLongerDecryptsIsDroppedAndItsConnectionStillOpens()
+        UseStoredPasswords()
+        For Each row As DataRow In {connectionsDB.Tables("RDPConnections").Rows.Find(1), connectionsDB.Tables("ICAConnections").Rows.Find(1),
+                                    connectionsDB.Tables("VNCConnections").Rows.Find(2), connectionsDB.Tables("Folder").Rows.Find(2)}
+            row("Password") = "AAAAAAAAAAA="
+        Next
+        AnswerMessages(Sub() mp.SetMasterPassword("m1"))
+        Assert.True(IsDBNull(connectionsDB.Tables("VNCConnections").Rows.Find(2)("Password")))
+        Assert.Equal({"", "", "app-pw", "", ""}, PasswordsAfterRestart("m1"))
+        For Each form As Form In {New frmICAConnection(frmICAConnection.FormTask.EditConnection, 1), New frmVNCConnection(frmVNCConnection.FormTask.EditConnection, 2), New frmFolder(frmFolder.FormTask.EditFolder, 2)}
+            form.Show()
+            Assert.Equal("", form.Controls.Find("txtPassword", True).Single().Text)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ChangingTheMasterPasswordKeepsTheStoredPasswords()
         UseStoredPasswords()
         AnswerMessages(Sub() mp.SetMasterPassword("m1"))
