@@ -49,6 +49,7 @@ Public Class ImageCapture
             Dim ff = CType(IIf(sd.FilterIndex = 1, System.Drawing.Imaging.ImageFormat.Jpeg, System.Drawing.Imaging.ImageFormat.Png), System.Drawing.Imaging.ImageFormat)
             im.[Save](sd.FileName, ff)
         End If
+        im.Dispose()
     End Sub
 
     Public Sub ScreenToClipboard(ByVal ctrl As Control)

@@ -75,7 +75,7 @@ Public Class FormState
         Select Case _form.WindowState
             Case FormWindowState.Minimized
             Case Else
-                If WindowState = FormWindowState.Normal Then
+                If _form.WindowState = FormWindowState.Normal Then
                     Me.Location = _form.Location
                     Me.Size = _form.Size
                 Else
@@ -87,11 +87,10 @@ Public Class FormState
     End Sub
 
     Public Sub UpdateForm(ByRef _form As Form)
+        ' The normal size and place are set first, so that a maximized window restores to them.
+        _form.Size = Me.Size
+        _form.Location = Me.Location
         _form.WindowState = Me.WindowState
-        If _form.WindowState = FormWindowState.Normal Then
-            _form.Size = Me.Size
-            _form.Location = Me.Location
-        End If
     End Sub
 
     Public Function Serialize() As String
@@ -153,6 +152,7 @@ Public Class PingHost
         Catch ex As Exception
             Me.Result = New PingResult With {.Address = Me.HostName, .Status = If(ex.InnerException IsNot Nothing, ex.InnerException.Message, ex.Message), .Time = 0}
         End Try
+        pinger.Dispose()
     End Sub
 
     Private Function PingStatusLookup(ByVal s As System.Net.NetworkInformation.IPStatus) As String

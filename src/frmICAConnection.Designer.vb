@@ -303,7 +303,7 @@ Partial Class frmICAConnection
         '
         'txtICAPort
         '
-        Me.txtICAPort.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ConnectionsBindingSource, "Port", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "3389"))
+        Me.txtICAPort.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ConnectionsBindingSource, "Port", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "1494"))
         Me.txtICAPort.Enabled = False
         Me.txtICAPort.Location = New System.Drawing.Point(150, 144)
         Me.txtICAPort.Name = "txtICAPort"

@@ -196,7 +196,7 @@ Public Class frmICAConnection
         ' EndEdit pushes the bound control values into the row. The fields set above were written
         ' to the row directly.
         ConnectionsBindingSource.EndEdit()
-        DataConnections.AcceptChanges()
+        connectionsDB.AcceptChanges()
 
     End Sub
 

@@ -40,7 +40,7 @@ Public Class frmMasterPassword
 
         Dim intResult As MsgBoxResult
 
-        intResult = MsgBox("Universal Desktop Client protects stored credentials by encrypting passwords using the Master Password. If the Master Password has been lost, the  stored credentials are no longer usable." & vbCrLf & vbCrLf & "Do you wish to reset the Master Password and clear all stored credentials?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Universal Desktop Client")
+        intResult = MsgBox("Universal Desktop Client protects stored credentials by encrypting passwords using the Master Password. If the Master Password has been lost, the  stored credentials are no longer usable." & vbCrLf & vbCrLf & "Do you wish to reset the Master Password and clear all stored credentials?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Universal Desktop Client")
 
         ' Yes closes the dialog without a password check, after clearing every stored credential.
         If intResult = MsgBoxResult.Yes Then

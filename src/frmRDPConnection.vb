@@ -120,7 +120,7 @@ Public Class frmRDPConnection
             controlBinding.WriteValue()
         Next
         Me.ConnectionsBindingSource.EndEdit()
-        Me.DataConnections.AcceptChanges()
+        connectionsDB.AcceptChanges()
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click

@@ -68,7 +68,7 @@ Public Class frmVNCConnection
         End If
         Me.DialogResult = Windows.Forms.DialogResult.OK
         ConnectionsBindingSource.EndEdit()
-        DataConnections.AcceptChanges()
+        connectionsDB.AcceptChanges()
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
