@@ -20,6 +20,15 @@ Public Class frmMasterPassword
 
     End Sub
 
+    Private Sub frmMasterPassword_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' The window's own close button asks as Cancel does, and No keeps the prompt open. The
+        ' prompt that OK or "Forgotten password..." has disposed is not asked again.
+        If e.CloseReason = CloseReason.UserClosing AndAlso Not IsDisposed Then
+            cmdCancel_Click(sender, e)
+            e.Cancel = True
+        End If
+    End Sub
+
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
 
         ' Enter also reaches this check, since cmdOK is the AcceptButton.

@@ -84,6 +84,8 @@ Public Class StartTests
                         prompt.BeginInvoke(Sub()
                                                prompt.cmdCancel.Select()
                                                asked = AnswerMessages(Sub() prompt.cmdCancel.PerformClick(), DialogResult.No)
+                                               ' The window's own close button asks the same.
+                                               asked.AddRange(AnswerMessages(Sub() prompt.Close(), DialogResult.No))
                                                prompt.BeginInvoke(Sub()
                                                                       ready = prompt.Visible AndAlso prompt.ActiveControl Is prompt.txtPassword
                                                                       prompt.txtPassword.Text = "s3cret"
@@ -91,7 +93,8 @@ Public Class StartTests
                                                                   End Sub)
                                            End Sub)
                     End Sub)
-        Assert.Contains("will close", asked.Single())
+        Assert.Equal(2, asked.Count)
+        Assert.All(asked, Sub(text) Assert.Contains("will close", text))
         Assert.True(ready)
         Assert.Equal("s3cret", mp.Password)
     End Sub
