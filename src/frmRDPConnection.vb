@@ -44,8 +44,8 @@ Public Class frmRDPConnection
                 ' A folder ID of 0 means no folder was given, and ID_Folder is left at its
                 ' default.
                 If currentFolderID <> 0 Then
-                    Dim folder As DataRowView = ConnectionsBindingSource.Current
-                    Dim row As DataRow = folder.Row
+                    Dim rowView As DataRowView = ConnectionsBindingSource.Current
+                    Dim row As DataRow = rowView.Row
                     row("ID_Folder") = Me.currentFolderID
                 End If
 
@@ -54,8 +54,8 @@ Public Class frmRDPConnection
 
             Case FormTask.EditConnection
                 ConnectionsBindingSource.Filter = "ID_RDPConnections = " & Me.currentConnectionID
-                Dim Folder As DataRowView = ConnectionsBindingSource.Current
-                Dim row As DataRow = Folder.Row
+                Dim rowView As DataRowView = ConnectionsBindingSource.Current
+                Dim row As DataRow = rowView.Row
 
                 ' Load password
                 If row("Password").ToString.Length > 0 Then
@@ -78,8 +78,8 @@ Public Class frmRDPConnection
                 ' Cancel removes the row with this ID from the table, so the caller must pass the
                 ' ID of an already made copy, not the source connection.
                 ConnectionsBindingSource.Filter = "ID_RDPConnections = " & Me.currentConnectionID
-                Dim Folder As DataRowView = ConnectionsBindingSource.Current
-                Dim row As DataRow = Folder.Row
+                Dim rowView As DataRowView = ConnectionsBindingSource.Current
+                Dim row As DataRow = rowView.Row
 
                 ' Load password
                 If row("Password").ToString.Length > 0 Then
@@ -159,24 +159,24 @@ Public Class frmRDPConnection
         Dim dlgrdptoImport As New OpenFileDialog()
         dlgrdptoImport.Filter = "RDP Connection Files (*.rdp)|*.rdp"
 
-        Dim FileName As String = String.Empty
+        Dim fileContents As String = String.Empty
         If dlgrdptoImport.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
                 ' Grab .rdp file contents
-                Dim fsPuttyReg As System.IO.FileStream = DirectCast(dlgrdptoImport.OpenFile, System.IO.FileStream)
-                Dim srPuttyReg As New System.IO.StreamReader(fsPuttyReg)
-                FileName = srPuttyReg.ReadToEnd
-                srPuttyReg.Close()
-                fsPuttyReg.Close()
+                Dim fsRDPFile As System.IO.FileStream = DirectCast(dlgrdptoImport.OpenFile, System.IO.FileStream)
+                Dim srRDPFile As New System.IO.StreamReader(fsRDPFile)
+                fileContents = srRDPFile.ReadToEnd
+                srRDPFile.Close()
+                fsRDPFile.Close()
             Catch ex As Exception
-                ' FileName stays empty on failure, so no field is changed.
+                ' fileContents stays empty on failure, so no field is changed.
                 MsgBox("Could not read RDP Connection file.", MsgBoxStyle.Critical, "Universal Desktop Client")
             End Try
 
-            If FileName.Length > 0 Then
+            If fileContents.Length > 0 Then
                 ' Only the first character of vbCrLf acts as the separator, so every line after
                 ' the first keeps a leading line feed, which the Trim on the key removes.
-                Dim settingsArray As String() = FileName.Split(vbCrLf)
+                Dim settingsArray As String() = fileContents.Split(vbCrLf)
                 For Each setting As String In settingsArray
                     ' .rdp lines read "key:type:value", e.g. "full address:s:host1" gives "full
                     ' address", "s", "host1". Any colon inside the value splits it further,

@@ -228,18 +228,14 @@ Module modMain
     End Sub
 
     Friend Sub LoadVNCConnectionProperties(ByRef ConnectionProperties As VNCConnectionOptions)
-        Dim ConnID, connFolderID As String
-        Dim connUsername, connPassword, connDomain As String
-        connPassword = String.Empty
-        connDomain = String.Empty
-        ConnID = String.Empty
-        ConnID = ConnectionProperties.connectionID
+        Dim ConnID As String = ConnectionProperties.connectionID
+        Dim connPassword As String
         Dim item As dataConnections.VNCConnectionsRow = connectionsDB.Tables("VNCConnections").Select("ID_VNCConnections = " & ConnID)(0)
         Dim inheritCredentials As Boolean = item.inheritCredentials
-        Dim Folder As Integer = If(item.IsID_FolderNull, 0, item.ID_Folder)
-        If Folder = 0 Then inheritCredentials = False
+        Dim connFolderID As Integer = If(item.IsID_FolderNull, 0, item.ID_Folder)
+        If connFolderID = 0 Then inheritCredentials = False
         If inheritCredentials Then
-            Dim FolderRow As dataConnections.FolderRow = connectionsDB.Tables("Folder").Select("ID_Folder = " & Folder)(0)
+            Dim FolderRow As dataConnections.FolderRow = connectionsDB.Tables("Folder").Select("ID_Folder = " & connFolderID)(0)
             connPassword = If(FolderRow.IsPasswordNull() OrElse FolderRow.Password.Length <= 0, String.Empty, Decrypt(FolderRow.Password, FolderRow.Name))
         Else
             connPassword = If(item.IsPasswordNull() OrElse item.Password.Length <= 0, String.Empty, Decrypt(item.Password, item.Server))
@@ -247,7 +243,7 @@ Module modMain
         ConnectionProperties.Server = item.Server
         ConnectionProperties.Password = connPassword
         ConnectionProperties.Name = item.Name
-        ConnectionProperties.folderID = Folder
+        ConnectionProperties.folderID = connFolderID
         ConnectionProperties.Port = item.Port
         ConnectionProperties.ScaleEnable = item.ScaleEnable
         ConnectionProperties.ViewOnly = item.ViewOnly
