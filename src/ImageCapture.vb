@@ -46,8 +46,8 @@ Public Class ImageCapture
         If sd.ShowDialog() = DialogResult.OK Then
 
             ' FilterIndex is 1-based, so 1 means JPEG and any other value means PNG.
-            Dim ff = CType(IIf(sd.FilterIndex = 1, System.Drawing.Imaging.ImageFormat.Jpeg, System.Drawing.Imaging.ImageFormat.Png), System.Drawing.Imaging.ImageFormat)
-            im.[Save](sd.FileName, ff)
+            Dim ff = If(sd.FilterIndex = 1, System.Drawing.Imaging.ImageFormat.Jpeg, System.Drawing.Imaging.ImageFormat.Png)
+            im.Save(sd.FileName, ff)
         End If
         im.Dispose()
     End Sub

@@ -149,7 +149,7 @@ Public Class MasterPassword
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
                 pwd = Decrypt(CType(row("password"), String), PasswordKey(row))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, PasswordKey(row) & hash.GenerateHash(mp.Password))
                 Else
                     row("password") = Nothing
                 End If
@@ -161,7 +161,7 @@ Public Class MasterPassword
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
                 pwd = Decrypt(CType(row("password"), String), PasswordKey(row))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, PasswordKey(row) & hash.GenerateHash(mp.Password))
                 Else
                     row("password") = Nothing
                 End If
@@ -173,7 +173,7 @@ Public Class MasterPassword
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
                 pwd = Decrypt(CType(row("password"), String), PasswordKey(row))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, PasswordKey(row) & hash.GenerateHash(mp.Password))
                 Else
                     row("password") = Nothing
                 End If
@@ -185,7 +185,7 @@ Public Class MasterPassword
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
                 pwd = Decrypt(CType(row("password"), String), PasswordKey(row))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, PasswordKey(row) & hash.GenerateHash(mp.Password))
                 Else
                     row("password") = Nothing
                 End If
@@ -210,9 +210,9 @@ Public Class MasterPassword
         Dim pwd As String
         For Each row As DataRow In connectionsDB.Tables("RDPConnections").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), PasswordKey(row) & hash.GenerateHash(current))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, PasswordKey(row) & hash.GenerateHash(mp.Password))
                 Else
                     row("password") = Nothing
                 End If
@@ -222,9 +222,9 @@ Public Class MasterPassword
 
         For Each row As DataRow In connectionsDB.Tables("ICAConnections").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), PasswordKey(row) & hash.GenerateHash(current))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, PasswordKey(row) & hash.GenerateHash(mp.Password))
                 Else
                     row("password") = Nothing
                 End If
@@ -234,9 +234,9 @@ Public Class MasterPassword
 
         For Each row As DataRow In connectionsDB.Tables("VNCConnections").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), PasswordKey(row) & hash.GenerateHash(current))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, PasswordKey(row) & hash.GenerateHash(mp.Password))
                 Else
                     row("password") = Nothing
                 End If
@@ -246,9 +246,9 @@ Public Class MasterPassword
 
         For Each row As DataRow In connectionsDB.Tables("Folder").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), PasswordKey(row) & hash.GenerateHash(current))
                 If pwd IsNot Nothing Then
-                    row("password") = Encrypt(pwd, CStr(PasswordKey(row) & hash.GenerateHash(mp.Password)))
+                    row("password") = Encrypt(pwd, PasswordKey(row) & hash.GenerateHash(mp.Password))
                 Else
                     row("password") = Nothing
                 End If
@@ -305,7 +305,7 @@ Public Class MasterPassword
         Dim pwd As String
         For Each row As DataRow In connectionsDB.Tables("RDPConnections").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), PasswordKey(row) & hash.GenerateHash(current))
                 If pwd IsNot Nothing Then
                     row("password") = Encrypt(pwd, PasswordKey(row))
                 Else
@@ -317,7 +317,7 @@ Public Class MasterPassword
 
         For Each row As DataRow In connectionsDB.Tables("ICAConnections").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), PasswordKey(row) & hash.GenerateHash(current))
                 If pwd IsNot Nothing Then
                     row("password") = Encrypt(pwd, PasswordKey(row))
                 Else
@@ -329,7 +329,7 @@ Public Class MasterPassword
 
         For Each row As DataRow In connectionsDB.Tables("VNCConnections").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), PasswordKey(row) & hash.GenerateHash(current))
                 If pwd IsNot Nothing Then
                     row("password") = Encrypt(pwd, PasswordKey(row))
                 Else
@@ -341,7 +341,7 @@ Public Class MasterPassword
 
         For Each row As DataRow In connectionsDB.Tables("Folder").Select(Nothing, "Name ASC")
             If Not IsDBNull(row("password")) AndAlso Not String.IsNullOrEmpty(row("Password").ToString) Then
-                pwd = Decrypt(CType(row("password"), String), CStr(PasswordKey(row) & hash.GenerateHash(current)))
+                pwd = Decrypt(CType(row("password"), String), PasswordKey(row) & hash.GenerateHash(current))
                 If pwd IsNot Nothing Then
                     row("password") = Encrypt(pwd, PasswordKey(row))
                 Else
@@ -358,14 +358,10 @@ Public Class MasterPassword
     End Sub
 
     Private Function GeneratePassword(ByVal password As String) As String
-        Dim tHash As New tripleDES(password)
         Dim sha1Hash As New SHA1
 
-        Dim result2 As String
         Dim rijnHash As New Rijndael(sha1Hash.GenerateHash(password))
-        result2 = rijnHash.Encrypt(sha1Hash.GenerateHash(password))
-
-        Return result2
+        Return rijnHash.Encrypt(sha1Hash.GenerateHash(password))
     End Function
 
     ''' <summary>

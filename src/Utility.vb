@@ -1,6 +1,6 @@
 Public Class FormState
     Private _location As Point
-    Public Shadows Property Location() As Point
+    Public Property Location() As Point
         Get
             Return _location
         End Get
@@ -10,7 +10,7 @@ Public Class FormState
     End Property
 
     Private _size As Size
-    Public Shadows Property Size() As Size
+    Public Property Size() As Size
         Get
             Return _size
         End Get
@@ -20,7 +20,7 @@ Public Class FormState
     End Property
 
     Private _windowState As FormWindowState
-    Public Shadows Property WindowState() As FormWindowState
+    Public Property WindowState() As FormWindowState
         Get
             Return _windowState
         End Get

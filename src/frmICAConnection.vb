@@ -57,7 +57,7 @@ Public Class frmICAConnection
                 ' Folder ID 0 means no folder, so ID_Folder is left at the row's default.
                 If currentFolderID <> 0 Then
                     Dim rowView As DataRowView = CType(Me.ConnectionsBindingSource.Current, DataRowView)
-                    Dim connectionRow As DataConnections.ICAConnectionsRow = CType(rowView.Row, galrotra.dataConnections.ICAConnectionsRow)
+                    Dim connectionRow As dataConnections.ICAConnectionsRow = CType(rowView.Row, dataConnections.ICAConnectionsRow)
                     connectionRow.ID_Folder = currentFolderID
                 End If
 
@@ -67,7 +67,7 @@ Public Class frmICAConnection
                 Me.ConnectionsBindingSource.Filter = "ID_ICAConnections = " & currentConnectionID
 
                 Dim rowView As DataRowView = CType(Me.ConnectionsBindingSource.Current, DataRowView)
-                Dim connectionRow As DataConnections.ICAConnectionsRow = CType(rowView.Row, galrotra.dataConnections.ICAConnectionsRow)
+                Dim connectionRow As dataConnections.ICAConnectionsRow = CType(rowView.Row, dataConnections.ICAConnectionsRow)
 
                 If connectionRow("isPublishedApp") = True Then
                     radPublishedApp.Checked = True
@@ -85,7 +85,7 @@ Public Class frmICAConnection
                     If connectionRow("Password").ToString.Length > 0 Then
                         ' The stored password is encrypted with the published application name as
                         ' key, so it decrypts only while that name is unchanged.
-                        txtPassword.Text = Decrypt(connectionRow.Password, connectionRow.PublishedApplication.ToString)
+                        txtPassword.Text = Decrypt(connectionRow.Password, connectionRow.PublishedApplication)
                     End If
 
                 Else
@@ -93,7 +93,7 @@ Public Class frmICAConnection
                         ' Plain server connections use the server name as the password key, so
                         ' renaming the server without re-saving the password leaves it
                         ' undecryptable.
-                        txtPassword.Text = Decrypt(connectionRow.Password, connectionRow.Server.ToString)
+                        txtPassword.Text = Decrypt(connectionRow.Password, connectionRow.Server)
                     End If
                 End If
 
@@ -112,7 +112,7 @@ Public Class frmICAConnection
                 Me.ConnectionsBindingSource.Filter = "ID_ICAConnections = " & currentConnectionID
 
                 Dim rowView As DataRowView = CType(Me.ConnectionsBindingSource.Current, DataRowView)
-                Dim connectionRow As DataConnections.ICAConnectionsRow = CType(rowView.Row, galrotra.dataConnections.ICAConnectionsRow)
+                Dim connectionRow As dataConnections.ICAConnectionsRow = CType(rowView.Row, dataConnections.ICAConnectionsRow)
 
                 If connectionRow("isPublishedApp") = True Then
                     radPublishedApp.Checked = True
@@ -122,12 +122,12 @@ Public Class frmICAConnection
                     lstApplication.SelectedIndex = lstApplication.FindString(connectionRow("publishedApplication"))
 
                     If connectionRow("Password").ToString.Length > 0 Then
-                        txtPassword.Text = Decrypt(connectionRow.Password, connectionRow.PublishedApplication.ToString)
+                        txtPassword.Text = Decrypt(connectionRow.Password, connectionRow.PublishedApplication)
                     End If
 
                 Else
                     If connectionRow("Password").ToString.Length > 0 Then
-                        txtPassword.Text = Decrypt(connectionRow.Password, connectionRow.Server.ToString)
+                        txtPassword.Text = Decrypt(connectionRow.Password, connectionRow.Server)
                     End If
                 End If
 
@@ -164,7 +164,7 @@ Public Class frmICAConnection
             Exit Sub
         End If
         Dim rowView As DataRowView = CType(Me.ConnectionsBindingSource.Current, DataRowView)
-        Dim connectionRow As DataConnections.ICAConnectionsRow = CType(rowView.Row, galrotra.dataConnections.ICAConnectionsRow)
+        Dim connectionRow As dataConnections.ICAConnectionsRow = CType(rowView.Row, dataConnections.ICAConnectionsRow)
 
         connectionRow.IsPublishedApp = radPublishedApp.Checked
 

@@ -2,11 +2,11 @@ Public Class frmSetMasterPassword
 
     'Handle movement between pages
 
+    ''' <summary>
+    ''' Pages of the wizard. currentPage decides what Next and Back do, so every panel switch
+    ''' must set it too.
+    ''' </summary>
     Private Enum WizardPages
-        ''' <summary>
-        ''' Pages of the wizard. currentPage decides what Next and Back do, so every panel switch
-        ''' must set it too.
-        ''' </summary>
         SetPassword
         ActionChoice
         RemovePassword
@@ -237,6 +237,5 @@ Public Class frmSetMasterPassword
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Dispose()
-        Return
     End Sub
 End Class
