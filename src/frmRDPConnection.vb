@@ -103,6 +103,13 @@ Public Class frmRDPConnection
         Dim drv As DataRowView = ConnectionsBindingSource.Current
         Dim dr As DataRow = drv.Row
 
+        ' A binding writes its control's value to the row when the control loses the focus, so
+        ' the values that ImportRDPFile put in the controls are written here, before the server
+        ' is read as the password's key.
+        For Each controlBinding As Binding In Me.ConnectionsBindingSource.CurrencyManager.Bindings
+            controlBinding.WriteValue()
+        Next
+
         If txtPassword.TextLength = 0 OrElse Not chkStorePassword.Checked Then
             ' An empty password, or one that is not to be remembered, is stored as an empty string,
             ' which the load path skips instead of decrypting.
@@ -114,11 +121,6 @@ Public Class frmRDPConnection
         End If
 
         DialogResult = System.Windows.Forms.DialogResult.OK
-        ' A binding writes its control's value to the row when the control loses the focus, so
-        ' the values that ImportRDPFile put in the controls are written here.
-        For Each controlBinding As Binding In Me.ConnectionsBindingSource.CurrencyManager.Bindings
-            controlBinding.WriteValue()
-        Next
         Me.ConnectionsBindingSource.EndEdit()
         connectionsDB.AcceptChanges()
     End Sub

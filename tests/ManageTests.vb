@@ -193,10 +193,11 @@ Public Class ManageTests
                                         picker.Controls.OfType(Of ComboBox).Last(Function(c) c.GetType() Is GetType(ComboBox)).Text = rdp
                                         picker.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
                                     End Sub)
+                        form.txtPassword.Text = "imp-pw"
                         form.cmdOK.PerformClick()
                     End Sub)
         Dim row As DataRow = ReadBack("RDPConnections", "Name = 'imp.example'").Single()
-        Assert.Equal("imp.example|importer|IMPDOM|4|3", String.Join("|", row("Server"), row("Username"), row("Domain"), row("ID_RDPColourDepth"), row("ID_RDPSound")))
+        Assert.Equal("imp.example|importer|IMPDOM|4|3|imp-pw", String.Join("|", row("Server"), row("Username"), row("Domain"), row("ID_RDPColourDepth"), row("ID_RDPSound"), Decrypt(row("Password"), "imp.example")))
         Assert.Equal({False, True, False, False, False, True, False, True},
                      {row("localDrives"), row("localPrinters"), row("Clipboard"), row("reconnectOnDrop"), row("disableWallpaper"), row("disableFullWindowDrag"), row("disableMenuAnimation"), row("disableThemes")})
     End Sub
